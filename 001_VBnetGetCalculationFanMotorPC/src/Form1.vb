@@ -27,11 +27,11 @@ Public Class Form1
     '-----------------------------------------------------------------------------------------------------
     '01 Set XML path PC
     <DllImport("EbmPapstFan.dll", EntryPoint:="SET_XML_PATH_PC", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)>
-    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal path_PAnsiChar As String) As Integer
+    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.LPStr)> ByVal path_PAnsiChar As String) As Integer
     End Function
     '02 Get product 
     <DllImport("EbmPapstFan.dll", EntryPoint:="GET_PRODUCTS_PC", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)>
-    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByRef fanDescription As String) As Integer
+    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.LPStr)> ByRef fanDescription As String) As Integer
     End Function
     '03 Get Calculation Fanmotor
     <DllImport("EbmPapstFan.dll", EntryPoint:="GET_CALCULATION_FANMOTOR", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)>

@@ -10,19 +10,19 @@ Public Class Form1
     'DLL Import SET_XML_PATH_PC
     <DllImport("EbmPapstFan.dll", EntryPoint:="SET_XML_PATH_PC", CharSet:=CharSet.Ansi, _
                CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal path_PAnsiChar As String) As Integer
+    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.LPStr)> ByVal path_PAnsiChar As String) As Integer
     End Function
     '#################################################################################################################
     'DLL Import GET_PRODUCTS_PC
     <DllImport("EbmPapstFan.dll", EntryPoint:="GET_PRODUCTS_PC", CharSet:=CharSet.Ansi, _
                CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByRef fanDescription As String) As Integer
+    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.LPStr)> ByRef fanDescription As String) As Integer
     End Function
     '#################################################################################################################
     'DLL Import GET_DIMENSIONS_PC
     <DllImport("EbmPapstFan.dll", EntryPoint:="GET_DIMENSIONS_PC", CharSet:=CharSet.Ansi, _
                CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function GET_DIMENSIONS_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByVal separator As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_DIMENSIONS_PC(<MarshalAs(UnmanagedType.LPStr)> ByVal fanDescription As String, ByVal separator As String, ByRef buffer As String) As Integer
     End Function
     '#################################################################################################################
 

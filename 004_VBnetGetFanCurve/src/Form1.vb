@@ -11,7 +11,7 @@ Public Class Form1
     ''' </summary>
     ''' <returns>Error code</returns>
     <DllImport("EbmPapstFan.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal path_PAnsiChar As String) As Integer
+    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.LPStr)> ByVal path_PAnsiChar As String) As Integer
     End Function
 
     ''' <summary>
@@ -19,7 +19,7 @@ Public Class Form1
     ''' </summary>
     ''' <returns>NUMBER OF PRODUCTS</returns>
     <DllImport("EbmPapstFan.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByRef fanDescription As String) As Integer
+    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.LPStr)> ByRef fanDescription As String) As Integer
     End Function
 
     ''' <summary>
@@ -27,7 +27,7 @@ Public Class Form1
     ''' </summary>
     ''' <returns>Error code</returns>
     <DllImport("EbmPapstFan.dll", CharSet:=CharSet.Ansi, CallingConvention:=CallingConvention.StdCall)> _
-    Public Shared Function GET_FAN_CURVE(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_FAN_CURVE(<MarshalAs(UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
 
     '*****************************************************************************************

@@ -35,20 +35,20 @@ Partial Public Class Form1
     ''' not at startup.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="SET_XML_PATH_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function SET_XML_PATH_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal path_PAnsiChar As String) As Integer
+    Public Shared Function SET_XML_PATH_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal path_PAnsiChar As String) As Integer
     End Function
     ''' <summary>
-    ''' Unlike the ByVal use in the GET_GRAPH functions, fanDescription is an in/out ANSI BSTR here.
-    ''' The library may replace the BSTR in the slot. On return the marshaler converts whatever BSTR
-    ''' is there and frees it with SysFreeString, so a replacement must be allocated as a BSTR. An
-    ''' empty string goes in as a zero-length BSTR, and Nothing goes in as a null pointer.
+    ''' Unlike the ByVal use in the GET_GRAPH functions, fanDescription is an in/out ANSI string
+    ''' here, passed as a pointer to a char pointer. The library writes its text into the buffer the
+    ''' caller filled, and on return the marshaler converts what is there and frees it. Nothing goes
+    ''' in as a null pointer.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_PRODUCTS_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_PRODUCTS_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByRef fanDescription As String) As Integer
+    Public Shared Function GET_PRODUCTS_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByRef fanDescription As String) As Integer
     End Function
     ''' <summary>
-    ''' Two string conventions meet in one call: fanDescription goes out as an ANSI BSTR, while
-    ''' buffer, having no MarshalAs, is marshaled as a ByRef ANSI string, that is, a pointer to a
+    ''' Two string conventions meet in one call: fanDescription goes out as an ANSI char pointer,
+    ''' while buffer, having no MarshalAs, is marshaled as a ByRef ANSI string, that is, a pointer to a
     ''' char pointer. Before the call the current buffer text is copied into native memory, and
     ''' Nothing is passed as a null pointer. After the call the marshaler reads the char pointer the
     ''' library left there as a null-terminated ANSI string and releases it with CoTaskMemFree, so
@@ -56,76 +56,76 @@ Partial Public Class Form1
     ''' status the managed side receives.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_PFA_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_PFA_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_PFA_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
-    ''' Same contract as GET_GRAPH_PFA_PC: ANSI BSTR in, ByRef ANSI string out, Integer result. Only
+    ''' Same contract as GET_GRAPH_PFA_PC: ANSI string in, ByRef ANSI string out, Integer result. Only
     ''' the entry point differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_N_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_N_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_N_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same marshaling and memory rules as GET_GRAPH_PFA_PC; the buffer is freed with CoTaskMemFree
     ''' after the call.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_PT_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_PT_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_PT_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; a Nothing buffer goes in as a null pointer.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_ETA_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_ETA_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_ETA_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_POWER_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_POWER_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_POWER_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; the description is converted with the ANSI code page.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_I_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_I_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_I_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_MD_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_MD_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_MD_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; the returned text is copied before its native memory is
     ''' released.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_META_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_META_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_META_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_SOUNDPRESSURE_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_SOUNDPRESSURE_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_SOUNDPRESSURE_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_SOUNDPOWER_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_SOUNDPOWER_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_SOUNDPOWER_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_RPM_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_RPM_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_RPM_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
     ''' <summary>
     ''' Same contract as GET_GRAPH_PFA_PC; only the entry point name differs.
     ''' </summary>
     <System.Runtime.InteropServices.DllImport("EbmPapstFan.dll", EntryPoint:="GET_GRAPH_SOUND_PC", CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, CharSet:=System.Runtime.InteropServices.CharSet.Ansi)> _
-    Public Shared Function GET_GRAPH_SOUND_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function GET_GRAPH_SOUND_PC(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
     End Function
 
 End Class

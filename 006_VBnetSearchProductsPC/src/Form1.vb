@@ -12,7 +12,7 @@ Partial Public Class Form1
     '---------------------------------------------------- method SET_XML_PATH_PC ----------------------------------------------------
     <DllImport("EbmPapstFan.dll", EntryPoint:="SET_XML_PATH_PC", CallingConvention:=CallingConvention.StdCall, CharSet:= _
      CharSet.Ansi)> _
-    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal path_PAnsiChar As String) As Integer
+    Public Shared Function SET_XML_PATH_PC(<MarshalAs(UnmanagedType.LPStr)> ByVal path_PAnsiChar As String) As Integer
 
     End Function
 
@@ -20,14 +20,14 @@ Partial Public Class Form1
     '---------------------------------------------------- method GET_PRODUCTS_PC ----------------------------------------------------
     <DllImport("EbmPapstFan.dll", EntryPoint:="GET_PRODUCTS_PC", CallingConvention:=CallingConvention.StdCall, CharSet:= _
      CharSet.Ansi)> _
-    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.AnsiBStr)> ByRef fanDescription As String) As Integer
+    Public Shared Function GET_PRODUCTS_PC(<MarshalAs(UnmanagedType.LPStr)> ByRef fanDescription As String) As Integer
 
     End Function
 
     '---------------------------------------------------- method SEARCH_PRODUCTS ----------------------------------------------------
     <DllImport("EbmPapstFan.dll", EntryPoint:="SEARCH_PRODUCTS", CallingConvention:=CallingConvention.StdCall, CharSet:= _
      CharSet.Ansi)> _
-    Public Shared Function SEARCH_PRODUCTS(<MarshalAs(UnmanagedType.AnsiBStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
+    Public Shared Function SEARCH_PRODUCTS(<MarshalAs(UnmanagedType.LPStr)> ByVal fanDescription As String, ByRef buffer As String) As Integer
 
     End Function
 
