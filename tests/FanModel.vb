@@ -27,3 +27,29 @@ Friend Module FanModel
         Return value.ToString(format, Globalization.CultureInfo.InvariantCulture)
     End Function
 End Module
+
+''' <summary>The quantities of the full-speed curve at flow V [m3/h], by the 005 button that fits them.</summary>
+Friend Module FullSpeedCurve
+    Public Function Value(fan As XElement, rho As Double, flow As Double, button As String) As Double
+        Dim x = flow / Number(fan, "qmax")
+        Dim load = Number(fan, "po0") + (Number(fan, "pomax") - Number(fan, "po0")) * x
+        Dim psf = Number(fan, "pmax") * rho / 1.2 * (1 - x * x)
+        Dim po = rho / 1.2 * load
+        Dim pe = po / (Number(fan, "etamot") / 100)
+        Dim lwa = Number(fan, "lwa") + 10 * Math.Log10(load / Number(fan, "pomax"))
+        Dim spectrum = fan.@spectrum.Split(" "c).Sum(Function(band) 10 ^ (Double.Parse(band, Globalization.CultureInfo.InvariantCulture) / 10))
+        Select Case button
+            Case "Pfa" : Return psf
+            Case "n", "RPM" : Return Number(fan, "nmax")
+            Case "Pt" : Return psf + rho / 2 * (flow / 3600 / Number(fan, "area")) ^ 2
+            Case "Eta" : Return flow / 3600 * psf / pe * 100
+            Case "P1" : Return pe
+            Case "I" : Return pe / (Number(fan, "voltage") * Number(fan, "cosphi") * If(fan.@phases = "3", Math.Sqrt(3), 1))
+            Case "Md" : Return po / (2 * Math.PI * Number(fan, "nmax") / 60) * 100
+            Case "MEta" : Return Number(fan, "etamot")
+            Case "LpA" : Return lwa - 8
+            Case "LwA" : Return lwa
+            Case Else : Return lwa + 10 * Math.Log10(spectrum)
+        End Select
+    End Function
+End Module

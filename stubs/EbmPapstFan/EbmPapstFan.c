@@ -406,3 +406,145 @@ int GET_CALCULATION_FANMOTOR(int s1, int s2, const double *input, const char *ke
     memcpy(output + 32, tail, sizeof tail);
     return code;
 }
+
+/* ---- dimensions and search ---- */
+
+int GET_DIMENSIONS_PC(const char *request, const char *separator, char **buffer)
+{
+    Request q, dims;
+    Result r = {0};
+    char buf[1024];
+    const char *fan;
+    split(&q, request);
+    if (!fan_count)
+        return 1;
+    if (!(fan = find_fan(field(&q, 0))))
+        return 2;
+    split(&dims, attr(fan, "dims", buf, sizeof buf));
+    for (int i = 0; i < dims.count; i++)
+        put(&r, "%s%s", dims.field[i], separator ? separator : "");
+    hand_back(&r, buffer);
+    return 0;
+}
+
+int SEARCH_PRODUCTS(const char *request, char **buffer)
+{
+    Request q;
+    Result r = {0};
+    Point pt;
+    char id[256], type[256];
+    double V = 0, p = 0, tol = 0, rho = 0, B = INFINITY, H = INFINITY;
+    double *v[] = {&V, &p, &tol, &rho, &B, &H};
+    int found = 0;
+    split(&q, request);
+    if (numbers(&q, 0, 6, v)) {
+        rho = density(rho, 20, 0);
+        for (int i = 0; i < fan_count; i++) {
+            const char *fan = fans[i];
+            double full = num(fan, "pmax") * rho / RHO0 * (1 - pow(V / num(fan, "qmax"), 2));
+            if (operating_point(fan, rho, V, p, 0, num(fan, "voltage"), &pt) == 0 && full <= p * (1 + tol / 100) &&
+                num(fan, "width") <= B && num(fan, "height") <= H) {
+                put(&r, "%s;%s;%.2f;%.2f;%.2f;0;", attr(fan, "id", id, sizeof id), attr(fan, "type", type, sizeof type),
+                    pt.n, pt.Pe, pt.eta_e);
+                found++;
+            }
+        }
+    }
+    hand_back(&r, buffer);
+    return found;
+}
+
+/* ---- polynomials of the full-speed curve ---- */
+
+enum { PSF, SPEED, PF, ETA_ES, PE, CURRENT, TORQUE, ETA_O, LPA, LWA, LW };
+
+static double quantity(const Point *p, int which)
+{
+    double values[] = {p->psf, p->n, p->pf, p->eta_es, p->Pe, p->I, p->Md, p->eta_o, p->lwa_io - 8, p->lwa_io, p->lw_io};
+    return values[which];
+}
+
+/* Least squares polynomial c[0..d] (c[k] for t^k) through m points, by Householder QR. */
+static void fit(const double *t, const double *y, int m, int d, double *c)
+{
+    int n = d + 1;
+    double a[41][11], b[41], v[41];
+    for (int i = 0; i < m; i++) {
+        for (int k = 0; k < n; k++)
+            a[i][k] = pow(t[i], k);
+        b[i] = y[i];
+    }
+    for (int k = 0; k < n; k++) {
+        double norm = 0, vv = 0, s;
+        for (int i = k; i < m; i++)
+            norm += a[i][k] * a[i][k];
+        norm = sqrt(norm);
+        for (int i = k; i < m; i++)
+            v[i] = a[i][k];
+        v[k] += a[k][k] > 0 ? norm : -norm;
+        for (int i = k; i < m; i++)
+            vv += v[i] * v[i];
+        if (vv == 0)
+            continue;
+        for (int j = k; j < n; j++) {
+            s = 0;
+            for (int i = k; i < m; i++)
+                s += v[i] * a[i][j];
+            for (int i = k; i < m; i++)
+                a[i][j] -= 2 * s / vv * v[i];
+        }
+        s = 0;
+        for (int i = k; i < m; i++)
+            s += v[i] * b[i];
+        for (int i = k; i < m; i++)
+            b[i] -= 2 * s / vv * v[i];
+    }
+    for (int k = n - 1; k >= 0; k--) {
+        double s = b[k];
+        for (int j = k + 1; j < n; j++)
+            s -= a[k][j] * c[j];
+        c[k] = s / a[k][k];
+    }
+}
+
+/* "id;grade;rho;": the coefficients in V [m3/h], highest power first. */
+static int graph(const char *request, char **buffer, int which)
+{
+    Request q;
+    Result r = {0};
+    Point p;
+    const char *fan;
+    double grade = 0, rho = 1.2, t[41], y[41], c[11];
+    double *v[] = {&grade, &rho};
+    split(&q, request);
+    if (!fan_count)
+        return 1;
+    if (!(fan = find_fan(field(&q, 0))))
+        return 2;
+    if (!numbers(&q, 1, 2, v) || grade != floor(grade) || grade < 1 || grade > 10 || rho <= 0)
+        return 3;
+    double qmax = num(fan, "qmax");
+    for (int i = 0; i <= 40; i++) {
+        t[i] = i / 40.0;
+        model(fan, rho, t[i] * qmax, 1, num(fan, "voltage"), &p);
+        y[i] = quantity(&p, which);
+    }
+    fit(t, y, 41, (int)grade, c);
+    for (int k = (int)grade; k >= 0; k--)
+        put(&r, "%.10g;", c[k] / pow(qmax, k));
+    hand_back(&r, buffer);
+    return 0;
+}
+
+int GET_GRAPH_PFA_PC(const char *request, char **buffer) { return graph(request, buffer, PSF); }
+int GET_GRAPH_N_PC(const char *request, char **buffer) { return graph(request, buffer, SPEED); }
+int GET_GRAPH_PT_PC(const char *request, char **buffer) { return graph(request, buffer, PF); }
+int GET_GRAPH_ETA_PC(const char *request, char **buffer) { return graph(request, buffer, ETA_ES); }
+int GET_GRAPH_POWER_PC(const char *request, char **buffer) { return graph(request, buffer, PE); }
+int GET_GRAPH_I_PC(const char *request, char **buffer) { return graph(request, buffer, CURRENT); }
+int GET_GRAPH_MD_PC(const char *request, char **buffer) { return graph(request, buffer, TORQUE); }
+int GET_GRAPH_META_PC(const char *request, char **buffer) { return graph(request, buffer, ETA_O); }
+int GET_GRAPH_SOUNDPRESSURE_PC(const char *request, char **buffer) { return graph(request, buffer, LPA); }
+int GET_GRAPH_SOUNDPOWER_PC(const char *request, char **buffer) { return graph(request, buffer, LWA); }
+int GET_GRAPH_RPM_PC(const char *request, char **buffer) { return graph(request, buffer, SPEED); }
+int GET_GRAPH_SOUND_PC(const char *request, char **buffer) { return graph(request, buffer, LW); }
