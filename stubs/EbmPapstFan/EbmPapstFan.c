@@ -84,14 +84,20 @@ static void hand_back(const Result *r, char **buffer)
     }
 }
 
+/* Writes <folder>/<name> into buf; the folder may end in '/'. */
+static void path_in(char *buf, size_t size, const char *folder, const char *name)
+{
+    size_t len = strlen(folder);
+    snprintf(buf, size, "%s%s%s", folder, len && folder[len - 1] == '/' ? "" : "/", name);
+}
+
 int SET_XML_PATH_PC(const char *path)
 {
     char file[4096], line[8192];
     clear_fans();
     if (!path)
         return 1;
-    size_t len = strlen(path);
-    snprintf(file, sizeof file, "%s%sfans.xml", path, len && path[len - 1] == '/' ? "" : "/");
+    path_in(file, sizeof file, path, "fans.xml");
     FILE *f = fopen(file, "r");
     if (!f)
         return 1;
@@ -324,11 +330,10 @@ int GET_CCSI_DATA(const char *request, char **buffer)
 static void write_chart(const char *folder, const char *fan, const Request *q, const Point *pt)
 {
     static const char *tokens[] = {"psf", "Pe", "n", "eta_e", "eta_se", "I", "LwA_in", "LwA_out"};
-    char path[4096], id[256];
+    char path[4096], name[300], id[256];
     int chosen[8], count = 0;
-    size_t len = strlen(folder);
-    snprintf(path, sizeof path, "%s%s%s.csv", folder, len && folder[len - 1] == '/' ? "" : "/",
-             attr(fan, "id", id, sizeof id));
+    snprintf(name, sizeof name, "%s.csv", attr(fan, "id", id, sizeof id));
+    path_in(path, sizeof path, folder, name);
     FILE *f = fopen(path, "w");
     if (!f)
         return;
