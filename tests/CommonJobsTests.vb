@@ -35,6 +35,15 @@ Public Class CommonJobsTests
             Assert.Equal(fans.Select(Function(fan) fan(0)), Ctl(Of ComboBox)(form, "ComboBoxIdNo").Items.Cast(Of String)())
             Assert.Equal(fans.Select(Function(fan) fan(1)), Ctl(Of ComboBox)(form, "ComboBoxType").Items.Cast(Of String)())
             Assert.Equal(fans.Count.ToString(), Text(form, "TextBoxElements"))
+
+            Dim noFans = Path.Combine(Path.GetTempPath(), "no-fans")
+            Directory.CreateDirectory(noFans)
+            File.WriteAllText(Path.Combine(noFans, "fans.xml"), "<fans>" & vbLf & "</fans>" & vbLf)
+            Connect(form, noFans)
+            Click(form, "ButtonGetProductsPC")
+            Assert.Equal({"Number of existing ventilators: 0", expected(1)}, Items(form, "ListBoxProducts"))
+            Assert.Empty(Ctl(Of ComboBox)(form, "ComboBoxIdNo").Items)
+            Assert.Equal("0", Text(form, "TextBoxElements"))
         End Using
     End Sub
 
@@ -73,6 +82,9 @@ Public Class CommonJobsTests
             list.SelectedIndex = 5
             Assert.Equal({3, 3, 5}, {ids.SelectedIndex, types.SelectedIndex, list.SelectedIndex})
             If idBox.Length > 0 Then Assert.Equal(fans(3)(0), idBox(0).Text)
+
+            list.SelectedIndex = -1
+            Assert.Equal({3, 3, -1}, {ids.SelectedIndex, types.SelectedIndex, list.SelectedIndex})
         End Using
     End Sub
 End Class

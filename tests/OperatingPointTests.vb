@@ -37,8 +37,12 @@ Public Class OperatingPointTests
     End Sub
 
     <Fact>
-    Public Sub CalculationFanmotor_AboveTheCurveGivesCode4AndWithoutPrerequisiteClearsTheOutput()
+    Public Sub CalculationFanmotor_RefusesTextAsNumberAboveTheCurveGivesCode4AndWithoutPrerequisiteClearsTheOutput()
         Using form = OpenWithProducts(GetType(VB.net__Get__Calculation__FanMotor__PC.Form1))
+            SetPoint(form, "abc")
+            Assert.Equal("Only numerary input accepted!", ClickForMessage(form, "buttonGetCalculationFanmotor"))
+            Assert.Equal("", Text(form, "textBoxErrCodeFanmotor"))
+
             SetPoint(form, "1600")
             Click(form, "buttonGetCalculationFanmotor")
             Assert.Equal("4", Text(form, "textBoxErrCodeFanmotor"))
@@ -94,9 +98,12 @@ Public Class OperatingPointTests
     End Sub
 
     <Fact>
-    Public Sub GetCCSIData_WithoutProducts_SaysSoAndClearsTheBoxes()
+    Public Sub GetCCSIData_WithoutAirVolumeOrProducts_SaysSoAndClearsTheBoxes()
         Using form = OpenWithProducts(GetType(VB.net__Get__CSSI__Data.Form1))
             Click(form, "ButtonGetCCSIDATA")
+            SetText(form, "TextBoxAirVolume", "")
+            Assert.Equal("Only numerary input accepted!", ClickForMessage(form, "ButtonGetCCSIDATA"))
+
             Connect(form, MissingFolder)
             Assert.Equal("No database is selected", ClickForMessage(form, "ButtonGetProductsPC"))
 
@@ -156,13 +163,15 @@ Public Class OperatingPointTests
     End Sub
 
     <Fact>
-    Public Sub GetFanCurve_TooLargeFanGivesCode5AndWithoutPrerequisiteClearsTheBoxes()
+    Public Sub GetFanCurve_TooLargeFanGivesCode5WithoutVolumeSaysSoAndWithoutPrerequisiteClearsTheBoxes()
         Using form = OpenWithProducts(GetType(VB.net__Get__Fan__Curve.Form1))
             SetPoint(form, "900")
             SetText(form, "TextBox_B", "300")
             Click(form, "ButtonGET_FAN_CURVE")
             Assert.Equal("5", Text(form, "TextBoxErrCodeGET_FAN_CURVE"))
             Assert.Equal("0.00", Text(form, "TextBox3"))
+            SetText(form, "TextBoxVolume", "")
+            Assert.Equal("Only numerary input accepted!", ClickForMessage(form, "ButtonGET_FAN_CURVE"))
 
             Connect(form, MissingFolder)
             Assert.StartsWith(Prerequisite, ClickForMessage(form, "ButtonGET_FAN_CURVE"))

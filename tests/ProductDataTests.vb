@@ -63,12 +63,14 @@ Public Class ProductDataTests
     End Sub
 
     <Fact>
-    Public Sub Polynom_RefusesADensityOutOfRangeAndWithoutPrerequisiteClearsAllRows()
+    Public Sub Polynom_RefusesADensityOutOfRangeOrNotANumberAndWithoutPrerequisiteClearsAllRows()
         Using form = OpenWithProducts(GetType(VB.net__Get__Polynom__PC.Form1))
-            SetText(form, "textBoxDensity", "1.5")
-            Assert.StartsWith("Density not valid!", ClickForMessage(form, "button13"))
-            Assert.Equal("Density not valid!", Text(form, "labelDensityErr"))
-            Assert.Equal("", Text(form, "textBoxDensity"))
+            For Each refused In {"1.5", "abc"}
+                SetText(form, "textBoxDensity", refused)
+                Assert.StartsWith("Density not valid!", ClickForMessage(form, "button13"))
+                Assert.Equal("Density not valid!", Text(form, "labelDensityErr"))
+                Assert.Equal("", Text(form, "textBoxDensity"))
+            Next
             SetText(form, "textBoxDensity", "1.2")
             Click(form, "button14")
             Assert.Equal("", Text(form, "labelDensityErr"))

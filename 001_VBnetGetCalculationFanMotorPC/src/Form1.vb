@@ -93,7 +93,7 @@ Public Class Form1
             ' Fills dbINPUT and sbKEY, which the next call hands to the DLL, so this must run
             ' first.
             get_input_value()
-            list_item_calculation_fanmotor()
+            If errMessage = "" Then list_item_calculation_fanmotor()
         Else
 
             'House keeping
@@ -167,9 +167,9 @@ Public Class Form1
     ' Show products if product is choosen in Listbox
     '        _______________________________________________evt. Hochzähler
     Private Sub listBoxProducts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxProducts.SelectedIndexChanged
-        ' To avoid an exception caused by -2
-        If Not ListBoxProducts.SelectedIndex = 0 And Not ListBoxProducts.SelectedIndex = 1 Then
-            ' Indices 0 and 1 are the header rows, which have no combo entry.
+        ' To avoid an exception caused by a negative combo index
+        If ListBoxProducts.SelectedIndex > 1 Then
+            ' Indices 0 and 1 are the header rows, which have no combo entry; -1 is no row.
             ComboBoxIdNo.SelectedIndex = ListBoxProducts.SelectedIndex - 2
             ComboBoxType.SelectedIndex = ListBoxProducts.SelectedIndex - 2
         End If
@@ -239,6 +239,7 @@ Public Class Form1
     Private Sub get_input_value()
         ' Variablen zuweisen zur Übergabe in der Dll. Übergabe als Double
         Array.Clear(dbINPUT, 0, dbINPUT.Length)
+        errMessage = ""
 
         Dim intO As Integer = 0
         Try
@@ -315,10 +316,10 @@ Public Class Form1
             End If
 
         Catch exc As FormatException
-            ' The slots not yet filled stay 0 from the clear above, and the caller still runs the
-            ' calculation with them.
+            ' The caller runs no calculation while errMessage is set, and no key is added.
             errMessage = exc.ToString()
             MessageBox.Show("Only numerary input accepted!", "Wrong input value")
+            Return
         End Try
 
         ' Produkt KEY an $chKey weitergeben

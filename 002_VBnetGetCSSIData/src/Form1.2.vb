@@ -93,11 +93,13 @@ Partial Public Class Form1
         ListBoxProducts.Items.Insert(0, ("Number of existing ventilators: " & anz))
         ListBoxProducts.Items.Insert(1, ("-------------------------------------------"))
 
-        ' With no pairs parsed, the combo is empty and this assignment throws
-        ' ArgumentOutOfRangeException. Otherwise it raises comboBoxIdNo_SelectedIndexChanged,
-        ' which selects the first fan in the other lists and fills TextBoxIdNo.
-        ComboBoxIdNo.SelectedIndex = 0
-        ComboBoxType.SelectedIndex = 0
+        ' With no pairs parsed, the combos are empty and no fan is selected. Otherwise this raises
+        ' comboBoxIdNo_SelectedIndexChanged, which selects the first fan in the other lists and
+        ' fills TextBoxIdNo.
+        If anz > 0 Then
+            ComboBoxIdNo.SelectedIndex = 0
+            ComboBoxType.SelectedIndex = 0
+        End If
 
         ' This count text is the gate checked by ButtonGetCCSIDATA_Click.
         TextBoxElements.Text = anz.ToString
@@ -419,8 +421,13 @@ Partial Public Class Form1
         If TextBoxElements.Text <> "" And TextBox_DLL_Error_Code.Text = "0" Then
 
             ' get_input_value returns the sbInputData instance itself, so this assignment keeps
-            ' the same builder.
-            sbInputData = get_input_value()
+            ' the same builder. An air volume that is not a number sends no request.
+            Try
+                sbInputData = get_input_value()
+            Catch exc As FormatException
+                MessageBox.Show("Only numerary input accepted!", "Wrong input value")
+                Return
+            End Try
 
             '----------------------------------------------------------------------------
             ' call C++ library and evaluation
@@ -471,9 +478,9 @@ Partial Public Class Form1
 
     '-------------------------------------------------------------------------------------------------
     Private Sub listBoxProducts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBoxProducts.SelectedIndexChanged
-        ' Indices 0 and 1 are the header lines, not fans, so they must not move the combo
-        ' selections.
-        If Not (ListBoxProducts.SelectedIndex = 0) And Not (ListBoxProducts.SelectedIndex = 1) Then
+        ' Indices 0 and 1 are the header lines, not fans, and -1 is no line, so they must not move
+        ' the combo selections.
+        If ListBoxProducts.SelectedIndex > 1 Then
             ComboBoxIdNo.SelectedIndex = ListBoxProducts.SelectedIndex - 2
             ComboBoxType.SelectedIndex = ListBoxProducts.SelectedIndex - 2
         End If

@@ -49,8 +49,11 @@ Public Class Form1
         ListBoxProducts.Items.Insert(0, "Number of existing ventilators: " & CStr(j))
         ListBoxProducts.Items.Insert(1, "-------------------------------------------")
 
-        ComboBoxIdNo.SelectedIndex = 0
-        ComboBoxType.SelectedIndex = 0
+        ' With no fans there is no first entry to select.
+        If j > 0 Then
+            ComboBoxIdNo.SelectedIndex = 0
+            ComboBoxType.SelectedIndex = 0
+        End If
         TextBoxElements.Text = j.ToString
     End Sub
 

@@ -65,9 +65,11 @@ Public Class Form1
         ListBoxProducts.Items.Insert(1, "-------------------------------------------")
         ' The header rows must already be inserted here. This assignment raises
         ' comboBoxIdNo_SelectedIndexChanged, which fills TextBoxIdNo and selects list row
-        ' SelectedIndex + 2.
-        ComboBoxIdNo.SelectedIndex = 0
-        ComboBoxType.SelectedIndex = 0
+        ' SelectedIndex + 2. With no fans there is no first entry to select.
+        If j > 0 Then
+            ComboBoxIdNo.SelectedIndex = 0
+            ComboBoxType.SelectedIndex = 0
+        End If
         ' A non-empty TextBoxElements is one of the two conditions check_GET_FAN_CURVE tests
         ' before calling the DLL.
         TextBoxElements.Text = j.ToString()
@@ -83,7 +85,12 @@ Public Class Form1
         'check that no field on Tab Page1 is empty
         If TextBoxElements.Text <> "" And TextBox_DLL_Error_Code.Text = "0" Then
 
-            TextBoxErrCodeGET_FAN_CURVE.Text = Convert.ToString(list_item_GET_FAN_CURVE())
+            ' A volume that is not a number sends no request.
+            Try
+                TextBoxErrCodeGET_FAN_CURVE.Text = Convert.ToString(list_item_GET_FAN_CURVE())
+            Catch exc As FormatException
+                MessageBox.Show("Only numerary input accepted!", "Wrong input value")
+            End Try
 
         Else
 
@@ -156,6 +163,8 @@ Public Class Form1
 
         '-----------------Extract Strings in string Array of items------------------------------
         Dim ResultArray() As String = fanStringIntern.Split(";")
+        ' A reply with fewer than the 30 fields read below is padded with empty fields.
+        If ResultArray.Length < 30 Then ReDim Preserve ResultArray(29)
 
         ListBox_GET_FAN_CURVE.Items.Clear()
 
@@ -231,8 +240,7 @@ Public Class Form1
         strings(27) = "    (pfs[Pa])"
         strings(28) = "    (qv [m³/h])"
 
-        ' Reads indices 0 to 29, so the DLL result must hold at least 30 ';'-separated fields.
-        ' With fewer, indexing throws IndexOutOfRangeException.
+        ' Reads indices 0 to 29; the fields that a short reply lacks show as empty.
         For i = 0 To 29
             ListBox_GET_FAN_CURVE.Items.Add(ResultArray(i) & strings(i))
         Next
@@ -336,8 +344,9 @@ Public Class Form1
     ''********************************************************************************
     Private Sub listBoxProducts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxProducts.SelectedIndexChanged
 
-        ' Rows 0 and 1 are the count line and the separator, so they map to no product.
-        If ListBoxProducts.SelectedIndex <> 0 And ListBoxProducts.SelectedIndex <> 1 Then
+        ' Rows 0 and 1 are the count line and the separator, so they map to no product; -1 is no
+        ' row.
+        If ListBoxProducts.SelectedIndex > 1 Then
             ComboBoxIdNo.SelectedIndex = ListBoxProducts.SelectedIndex - 2
             ComboBoxType.SelectedIndex = ListBoxProducts.SelectedIndex - 2
         End If

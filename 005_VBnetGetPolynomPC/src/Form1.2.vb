@@ -106,11 +106,11 @@ Partial Public Class Form1
 
     Private Sub check_density()
         If textBoxDensity.Text <> "" Then
-            Dim density As Double = Convert.ToDouble(textBoxDensity.Text)
+            Dim density As Double
 
-            ' The range 0.6 to 1.45 is inclusive. Text that is not a number throws in the
-            ' conversion above, before this check is reached.
-            If (density > 1.45) Or (density < 0.6) Then
+            ' The range 0.6 to 1.45 is inclusive. Text that is not a number is refused the same
+            ' way.
+            If Not Double.TryParse(textBoxDensity.Text, density) OrElse (density > 1.45) Or (density < 0.6) Then
                 ' The request that follows is built from this field, so after a rejected value it
                 ' carries an empty density.
                 textBoxDensity.Text = ""
@@ -460,8 +460,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub listBoxProducts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxProducts.SelectedIndexChanged
-        ' Rows 0 and 1 are the count and separator headers and have no matching combo entry.
-        If (ListBoxProducts.SelectedIndex <> 0) And (ListBoxProducts.SelectedIndex <> 1) Then
+        ' Rows 0 and 1 are the count and separator headers and have no matching combo entry; -1 is
+        ' no row.
+        If ListBoxProducts.SelectedIndex > 1 Then
             ComboBoxIdNo.SelectedIndex = ListBoxProducts.SelectedIndex - 2
             ComboBoxType.SelectedIndex = ListBoxProducts.SelectedIndex - 2
         End If

@@ -64,8 +64,11 @@ Partial Public Class Form1
         ListBoxProducts.Items.Insert(0, "Number of existing ventilators: " & count_strings)
         ListBoxProducts.Items.Insert(1, "-------------------------------------------")
 
-        ComboBoxIdNo.SelectedIndex = 0
-        ComboBoxType.SelectedIndex = 0
+        ' With no fans there is no first entry to select.
+        If count_strings > 0 Then
+            ComboBoxIdNo.SelectedIndex = 0
+            ComboBoxType.SelectedIndex = 0
+        End If
 
         TextBoxElements.Text = count_strings.ToString()
     End Sub
@@ -242,8 +245,8 @@ Partial Public Class Form1
 
     Private Sub listBoxProducts_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBoxProducts.SelectedIndexChanged
 
-        ' Rows 0 and 1 are headers with no matching combo box entry.
-        If ListBoxProducts.SelectedIndex <> 0 And ListBoxProducts.SelectedIndex <> 1 Then
+        ' Rows 0 and 1 are headers with no matching combo box entry, and -1 is no row.
+        If ListBoxProducts.SelectedIndex > 1 Then
             ComboBoxIdNo.SelectedIndex = ListBoxProducts.SelectedIndex - 2
             ComboBoxType.SelectedIndex = ListBoxProducts.SelectedIndex - 2
         End If

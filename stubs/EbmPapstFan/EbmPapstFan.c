@@ -105,7 +105,7 @@ int SET_XML_PATH_PC(const char *path)
         if (strstr(line, "<fan "))
             fans[fan_count++] = strdup(line);
     fclose(f);
-    return fan_count ? 0 : 1;
+    return 0;
 }
 
 int GET_PRODUCTS_PC(char **buffer)
