@@ -124,19 +124,16 @@ Public Class Form1
 
     'Show/Hide Output Data
     Private Sub buttonShowOutputData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonShowOutputData.Click
-        Dim boolIntern As Boolean
-        boolIntern = True
-
         ' Toggles visibility and keeps the button text naming the next action.
         Select Case richTextBoxOutputData.Visible
             Case Is = False
 
-                richTextBoxOutputData.Visible = boolIntern
+                richTextBoxOutputData.Visible = True
                 buttonShowOutputData.Text = "Hide Output Data"
 
-            Case Is = boolIntern
+            Case Is = True
 
-                richTextBoxOutputData.Visible = Not boolIntern
+                richTextBoxOutputData.Visible = False
                 buttonShowOutputData.Text = "Show Output Data"
 
         End Select

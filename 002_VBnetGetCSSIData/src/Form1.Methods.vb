@@ -115,10 +115,9 @@ Partial Public Class Form1
         '----------------------------------------------------------------------------
         ' preparation
         Dim inputData As String = Convert.ToString(sbInputDataIntern)
-        Dim fillChar As Char
-        ' fillChar is never assigned, so it is Chr(0), and the string is 4000 NUL characters. The
-        ' results are read back from charBuffer after the call, so its size must be set before it.
-        charBuffer = New String(fillChar, 4000)
+        ' 4000 NUL characters. The results are read back from charBuffer after the call, so its
+        ' size must be set before it.
+        charBuffer = New String(Chr(0), 4000)
 
         '----------------------------------------------------------------------------
         ' call C++ library
@@ -359,7 +358,7 @@ Partial Public Class Form1
         setPath = SET_XML_PATH_PC(TextBox_Pfad.Text)
 
         '----------------------------------------------------------------------------
-        ' evluation
+        ' evaluation
         If setPath = 0 Then
             TextBox_Status.Text = ""
             TextBox_Status.Text = "Connected"
@@ -387,10 +386,9 @@ Partial Public Class Form1
 
             '----------------------------------------------------------------------------
             ' preparation
-            Dim fillChar As Char
             ' Same preallocated 4000-character buffer as in list_item_CCSI_Data. The product list
             ' is read from it afterwards.
-            charBuffer = New String(fillChar, 4000)
+            charBuffer = New String(Chr(0), 4000)
 
             '----------------------------------------------------------------------------
             ' call C++ library

@@ -46,7 +46,7 @@ Public Class Form1
             i = i + 2
         Loop
         fanStringIntern = ""
-        ListBoxProducts.Items.Insert(0, "Number of existing ventilators: " & CStr(j))
+        ListBoxProducts.Items.Insert(0, "Number of existing ventilators: " & j)
         ListBoxProducts.Items.Insert(1, "-------------------------------------------")
 
         ' With no fans there is no first entry to select.

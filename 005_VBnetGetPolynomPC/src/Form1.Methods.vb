@@ -174,9 +174,7 @@ Partial Public Class Form1
         & textBoxDensity.Text & ";"
 
         ' 4000 characters are set aside for the native call to write its result into.
-        Dim resultValues(3999) As Char
-
-        results = New [String](resultValues)
+        results = New String(Chr(0), 4000)
 
         Select Case Mode
             Case "Pfa_PC"
@@ -353,8 +351,7 @@ Partial Public Class Form1
             Dim results As String
             Dim retrunError As Int32 = 99
 
-            Dim resultValues(3999) As Char
-            results = New [String](resultValues)
+            results = New String(Chr(0), 4000)
 
             retrunError = GET_PRODUCTS_PC(results)
 

@@ -111,7 +111,6 @@ Partial Public Class Form1
         Dim productsIntern As Integer = 99
         Dim fanDescription As String
         Dim fanString As String
-        Dim fanChar As Char
         ' Six fields, each ending in ';', in the order the library reads them, e.g.
         ' "6000;450;50;1,15;600;600;". The text is passed as typed, so a ';' inside any box would
         ' shift every later field.
@@ -121,10 +120,8 @@ Partial Public Class Form1
                     textBoxAirDensity.Text & ";" & _
                     Edit_Breite_Box.Text & ";" & _
                     Edit_Hoehe_Box.Text & ";"
-        fanChar = Nothing
-        ' A 4000-character string of NUL characters (the Char default), passed ByRef as the result
-        ' string.
-        fanDescription = New String(fanChar, 4000)
+        ' A 4000-character string of NUL characters, passed ByRef as the result string.
+        fanDescription = New String(Chr(0), 4000)
         productsIntern = SEARCH_PRODUCTS(fanString, fanDescription)
 
         show_Results_search_products_Data(fanDescription)
@@ -204,9 +201,7 @@ Partial Public Class Form1
         If TextBox_DLL_Error_Code.Text = "0" Then
             Dim products As Integer = 99
             Dim fanDescription As String
-            Dim fanChar As Char
-            fanChar = Nothing
-            fanDescription = New String(fanChar, 4000)
+            fanDescription = New String(Chr(0), 4000)
             products = GET_PRODUCTS_PC(fanDescription)
 
             show_results(products, fanDescription)
