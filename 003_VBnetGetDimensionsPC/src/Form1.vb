@@ -79,14 +79,14 @@ Public Class Form1
     End Sub
 
     Private Function list_item_dimensions_Data()
-        Dim ErrCodeDistance As Integer = 99
+        Dim ErrCodeDimensions As Integer = 99
         ' The library gets the product ID followed by ";".
         Dim LongFanStr = TextBoxIdNoDimensions.Text + ";"
-        Dim FanDistanceString As String = New String(Chr(0), 4000)
+        Dim FanDimensionsString As String = New String(Chr(0), 4000)
         Dim separator As String = textBoxSeparator.Text
-        ErrCodeDistance = GET_DIMENSIONS_PC(LongFanStr, separator, FanDistanceString)
-        show_Results_Dimensions_Data(FanDistanceString)
-        Return ErrCodeDistance
+        ErrCodeDimensions = GET_DIMENSIONS_PC(LongFanStr, separator, FanDimensionsString)
+        show_Results_Dimensions_Data(FanDimensionsString)
+        Return ErrCodeDimensions
     End Function
 
     Private Sub show_Results_Dimensions_Data(ByVal fanStringIntern As String)

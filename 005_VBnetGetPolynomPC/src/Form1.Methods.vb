@@ -166,7 +166,7 @@ Partial Public Class Form1
 
     Private Sub list_item_Graph(ByVal Mode As String)
         Dim results As String
-        Dim retrunError As Int32 = 99
+        Dim returnError As Int32 = 99
 
         ' The request has the form id;setting;density;, for example "123;2;1.2;".
         Dim inputData As String = ComboBoxIdNo.Text & ";" _
@@ -178,78 +178,78 @@ Partial Public Class Form1
 
         Select Case Mode
             Case "Pfa_PC"
-                retrunError = GET_GRAPH_PFA_PC(inputData, results)
+                returnError = GET_GRAPH_PFA_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "N_PC"
-                retrunError = GET_GRAPH_N_PC(inputData, results)
+                returnError = GET_GRAPH_N_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "Pt_PC"
-                retrunError = GET_GRAPH_PT_PC(inputData, results)
+                returnError = GET_GRAPH_PT_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "Eta_PC"
 
-                retrunError = GET_GRAPH_ETA_PC(inputData, results)
+                returnError = GET_GRAPH_ETA_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "P1_PC"
 
-                retrunError = GET_GRAPH_POWER_PC(inputData, results)
+                returnError = GET_GRAPH_POWER_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "I_PC"
 
-                retrunError = GET_GRAPH_I_PC(inputData, results)
+                returnError = GET_GRAPH_I_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "Md_PC"
 
-                retrunError = GET_GRAPH_MD_PC(inputData, results)
+                returnError = GET_GRAPH_MD_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "MEta_PC"
 
-                retrunError = GET_GRAPH_META_PC(inputData, results)
+                returnError = GET_GRAPH_META_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "LpA_PC"
 
-                retrunError = GET_GRAPH_SOUNDPRESSURE_PC(inputData, results)
+                returnError = GET_GRAPH_SOUNDPRESSURE_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "LwA_PC"
 
-                retrunError = GET_GRAPH_SOUNDPOWER_PC(inputData, results)
+                returnError = GET_GRAPH_SOUNDPOWER_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "RPM_PC"
 
-                retrunError = GET_GRAPH_RPM_PC(inputData, results)
+                returnError = GET_GRAPH_RPM_PC(inputData, results)
 
                 show_Results_Graph(results)
 
             Case "Sound_PC"
 
-                retrunError = GET_GRAPH_SOUND_PC(inputData, results)
+                returnError = GET_GRAPH_SOUND_PC(inputData, results)
 
                 show_Results_Graph(results)
 
         End Select
 
         ' This stays 99 when Mode matches none of the cases.
-        textBox133.Text = Convert.ToString(retrunError)
+        textBox133.Text = Convert.ToString(returnError)
 
     End Sub
 
@@ -349,13 +349,13 @@ Partial Public Class Form1
         If (TextBox_DLL_Error_Code.Text = "0") Then
 
             Dim results As String
-            Dim retrunError As Int32 = 99
+            Dim returnError As Int32 = 99
 
             results = New String(Chr(0), 4000)
 
-            retrunError = GET_PRODUCTS_PC(results)
+            returnError = GET_PRODUCTS_PC(results)
 
-            show_results(retrunError, results)
+            show_results(returnError, results)
         Else
             ' Without a connected database, all product lists and selections are reset so no stale
             ' product can be requested.

@@ -130,13 +130,13 @@ Partial Public Class Form1
 
     Private Sub show_Results_search_products_Data(fanStringIntern As String)
         Dim words As String() = fanStringIntern.Split(New Char() {";"c})
+        Dim record As Integer = 0
         Dim id_no As Integer = 0
-        Dim typ As Integer = 0
-        Dim n As Integer = 1
-        Dim Pe As Integer = 2
-        Dim eta_e As Integer = 3
-        Dim Deltap_s As Integer = 4
-        Dim sonova As Integer = 5
+        Dim typ As Integer = 1
+        Dim n As Integer = 2
+        Dim Pe As Integer = 3
+        Dim eta_e As Integer = 4
+        Dim error_code As Integer = 5
 
         ' Each result record has 6 fields. Example: 2 records plus the trailing ';' give 13
         ' elements, so count_words is 11. Records start at 0 and 6, and the check stops at 12.
@@ -145,30 +145,30 @@ Partial Public Class Form1
         listBox_search_products.Items.Clear()
         listBox_search_products.Items.Insert(0, "IdNo" & vbTab & vbTab & "Typ" & vbTab & vbTab & "n [1/min]" & vbTab & vbTab & "Pe [W]" & vbTab & vbTab & "ηe [%]" & vbTab & vbTab & "ErrorCode")
 
-        For id_no = 0 To count_words + 1
+        For record = 0 To count_words + 1
             ' Only this bound limits the rows. The For range alone would also allow a pass where
             ' no full record is left.
-            If (typ < count_words) Then
+            If (id_no < count_words) Then
 
                 ' Fields appear in the same order as the six header columns.
-                listBox_search_products.Items.Add(words(typ) & vbTab & vbTab & _
-                                                  words(n) & vbTab & _
+                listBox_search_products.Items.Add(words(id_no) & vbTab & vbTab & _
+                                                  words(typ) & vbTab & _
+                                                  words(n) & vbTab & vbTab & _
                                                   words(Pe) & vbTab & vbTab & _
                                                   words(eta_e) & vbTab & vbTab & _
-                                                  words(Deltap_s) & vbTab & vbTab & _
-                                                  words(sonova))
+                                                  words(error_code))
 
+                id_no = id_no + 6
                 typ = typ + 6
                 n = n + 6
                 Pe = Pe + 6
                 eta_e = eta_e + 6
-                Deltap_s = Deltap_s + 6
-                sonova = sonova + 6
+                error_code = error_code + 6
             End If
 
-            ' Together with the loop's own step of 1, id_no advances 6 per pass, matching the
+            ' Together with the loop's own step of 1, record advances 6 per pass, matching the
             ' record width.
-            id_no = id_no + 5
+            record = record + 5
         Next
     End Sub
 
